@@ -176,7 +176,7 @@ Partial Class Form1
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(46, 37)
         Me.Button3.TabIndex = 139
-        Me.Button3.Text = "53" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "L"
+        Me.Button3.Text = "53" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "I"
         Me.Button3.UseVisualStyleBackColor = False
         '
         'Button4
@@ -220,7 +220,7 @@ Partial Class Form1
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(46, 37)
         Me.Button7.TabIndex = 143
-        Me.Button7.Text = "49" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Ln"
+        Me.Button7.Text = "49" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "In"
         Me.Button7.UseVisualStyleBackColor = False
         '
         'Button8
@@ -912,7 +912,7 @@ Partial Class Form1
         Me.Button75.Name = "Button75"
         Me.Button75.Size = New System.Drawing.Size(46, 37)
         Me.Button75.TabIndex = 210
-        Me.Button75.Text = "77" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Lr"
+        Me.Button75.Text = "77" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Ir"
         Me.Button75.UseVisualStyleBackColor = False
         '
         'Button76
@@ -1284,7 +1284,7 @@ Partial Class Form1
         Me.Button61.Name = "Button61"
         Me.Button61.Size = New System.Drawing.Size(46, 37)
         Me.Button61.TabIndex = 258
-        Me.Button61.Text = "12" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Be"
+        Me.Button61.Text = "4" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Be"
         Me.Button61.UseVisualStyleBackColor = False
         '
         'LinkLabel1

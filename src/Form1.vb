@@ -150,7 +150,7 @@ Public Class Form1
 
     Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
 
-        TextBox1.Text = ("Clorine")
+        TextBox1.Text = ("Chlorine")
     End Sub
 
     Private Sub Button92_Click(sender As Object, e As EventArgs) Handles Button92.Click
@@ -285,7 +285,7 @@ Public Class Form1
 
     Private Sub Button75_Click(sender As Object, e As EventArgs) Handles Button75.Click
 
-        TextBox1.Text = ("Lridium")
+        TextBox1.Text = ("Iridium")
     End Sub
 
     Private Sub Button76_Click(sender As Object, e As EventArgs) Handles Button76.Click
@@ -345,7 +345,7 @@ Public Class Form1
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
-        TextBox1.Text = ("Lodine")
+        TextBox1.Text = ("Iodine")
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
@@ -365,7 +365,7 @@ Public Class Form1
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
 
-        TextBox1.Text = ("Lndium")
+        TextBox1.Text = ("Indium")
     End Sub
 
     Private Sub Button82_Click(sender As Object, e As EventArgs) Handles Button82.Click
@@ -385,7 +385,7 @@ Public Class Form1
 
     Private Sub Button71_Click(sender As Object, e As EventArgs) Handles Button71.Click
 
-        TextBox1.Text = ("Rodium")
+        TextBox1.Text = ("Rhodium")
     End Sub
 
     Private Sub Button36_Click(sender As Object, e As EventArgs) Handles Button36.Click
