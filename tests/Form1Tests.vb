@@ -27,6 +27,22 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData("Button75", "77", "Ir", "Iridium")>
+    <InlineData("Button20", "17", "Cl", "Chlorine")>
+    <InlineData("Button3", "53", "I", "Iodine")>
+    <InlineData("Button7", "49", "In", "Indium")>
+    <InlineData("Button71", "45", "Rh", "Rhodium")>
+    Public Sub TileShowsItsNumberAndSymbolAndClickShowsItsName(tileName As String, number As String, symbol As String, name As String)
+        Using form As New Form1()
+            form.Show()
+            Dim tile = CType(form.Controls(tileName), Button)
+            Assert.Equal(number & vbCrLf & symbol, tile.Text)
+            tile.PerformClick()
+            Assert.Equal(name, form.Controls("TextBox1").Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub LinkClickHandsTheUrlToProcessStart()
         Using form As New Form1()
